@@ -19,6 +19,14 @@ Public Class FormMain
     ''' </summary>
     Public flag As Integer
 
+    ''' <summary>
+    ''' The values of flag that FormAddNewEllipsoid dispatches on.
+    ''' </summary>
+    Public Enum Action
+        Add = 1
+        Change = 2
+    End Enum
+
     Public Sub New()
         InitializeComponent()
         AddHandler btnAddPoints.Click, AddressOf addPoints
@@ -79,6 +87,36 @@ Public Class FormMain
             ' The point array is empty at load, so the button starts disabled.
             btnTransformation.Enabled = If(point.Length > 0, True, False)
             btnSave.Enabled = False
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Appends the "name latitude longitude" lines of the file chosen in OpenFD to point(). A line
+    ''' with another number of fields stops the read; the lines before it stay.
+    ''' </summary>
+    Private Sub addPoints()
+        Try
+            With OpenFD
+                .Filter = "Текстови файлове (*.txt)|*.txt"
+                .Title = "Отваряне на файл:"
+                .InitialDirectory = default_directory
+            End With
+
+            If OpenFD.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Dim lineNumber As Integer = 0
+                For Each line As String In File.ReadAllLines(OpenFD.FileName, System.Text.Encoding.UTF8)
+                    lineNumber += 1
+                    Dim fields As String() = line.Split(" "c)
+                    If fields.Length <> 3 Then
+                        Throw New Exception(String.Format("Невалиден формат на данните на ред {0}", lineNumber))
+                    End If
+                    ReDim Preserve point(point.Length)
+                    point(UBound(point)) = New ReferenceSystem.GeographicPoint(fields(0), Double.Parse(fields(1)), Double.Parse(fields(2)), 0)
+                Next
+                btnTransformation.Enabled = point.Length > 0
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

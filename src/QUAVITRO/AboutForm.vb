@@ -8,8 +8,8 @@ Partial Public Class AboutForm
     ''' The form hides its control box, so this button closes the dialog.
     ''' </summary>
     Private Sub CloseForm() Handles CloseFormButton.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
 End Class

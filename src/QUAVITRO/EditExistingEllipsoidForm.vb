@@ -40,11 +40,8 @@ Public Class EditExistingEllipsoidForm
             Dim semiMajorAxisData As Double = Double.Parse(SemiMajorAxisInput.Text)
             Dim semiMinorAxisData As Double = Double.Parse(SemiMinorAxisInput.Text)
 
-            With MainForm.earthModel.ellipsoid(ellipsoidIndex)
-                .Name = ellipsoidName
-                .SemiMajorAxis = semiMajorAxisData
-                .SemiMinorAxis = semiMinorAxisData
-            End With
+            ' A new entry, so that its derived values follow the new axes.
+            MainForm.earthModel.ellipsoid(ellipsoidIndex) = New EarthModel.Ellipsoid(ellipsoidName, semiMajorAxisData, semiMinorAxisData)
 
             MainForm.EllipsoidsList.Items(ellipsoidIndex) = ellipsoidName
             With MainForm

@@ -163,7 +163,7 @@ Public Class MainForm
 
             ' One projection object is built per run, from the zone width and ellipsoid chosen at
             ' click time.
-            Dim gaussKruger As New GaussKruger(degree, earthModel.ellipsoid(zone))
+            Dim gaussKruger As New CoordinateReferenceSystem.Projected.GaussKruger(degree, earthModel.ellipsoid(zone))
 
             For i As Integer = 0 To geographicPointList.Count - 1
                 gaussKruger.Transform(geographicPointList(i).Latitude, geographicPointList(i).Longitude, Y, X, meridianConvergence, unitVectorOrtoH, mapScale, unitVectorOrtoV)
@@ -208,6 +208,8 @@ Public Class MainForm
 
     Private Sub ChangeEllipsoidIndex() Handles EllipsoidsList.SelectedIndexChanged
         Dim index As Integer = EllipsoidsList.SelectedIndex
+        ' Removing the selected item raises this with no selection (-1) before a new one is set.
+        If index < 0 Then Return
 
         SemiMajorAxis.Text = FormatNumber(earthModel.ellipsoid(index).SemiMajorAxis, 3, TriState.True, TriState.False, TriState.True)
         SemiMinorAxis.Text = FormatNumber(earthModel.ellipsoid(index).SemiMinorAxis, 3, TriState.True, TriState.False, TriState.True)

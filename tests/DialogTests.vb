@@ -1,0 +1,48 @@
+Public Class DialogTests
+    Inherits DataFolder
+
+    <Fact>
+    Public Sub AddEllipsoidMarksAnEmptyFieldAndAddsNothing()
+        My.MyProject.Forms.MainForm = Nothing
+        Dim main = My.MyProject.Forms.MainForm
+        main.Show()
+        Using form As New QUAVITRO.AddNewEllipsoidForm()
+            form.Show()
+            form.EllipsoidNameInput.Text = "Хейфорд 1909"
+            form.SemiMajorAxisInput.Text = "6378388"
+            form.SemiMinorAxisInput.Text = "  "
+            form.ApplyChangesButton.PerformClick()
+
+            Assert.Equal(Color.Aqua, form.SemiMinorAxisInput.BackColor)
+            Assert.NotEqual(Color.Aqua, form.SemiMajorAxisInput.BackColor)
+            Assert.Equal(3, main.earthModel.ellipsoid.Count)
+            Assert.Equal(3, main.EllipsoidsList.Items.Count)
+            Assert.False(main.SaveEllipsoidsDataButton.Font.Bold)
+        End Using
+        My.MyProject.Forms.MainForm = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub DegreesConverterConvertsBothWays()
+        Using form As New QUAVITRO.DegreesConversionForm()
+            form.DecimalDegreesInput.Text = "42.6975"
+            Assert.Equal({"42", "41", "51.0000"}, {form.DegreesOutput.Text, form.MinutesOutput.Text, form.SecondsOutput.Text})
+
+            form.DegreesInput.Text = "23"
+            form.MinutesInput.Text = "19"
+            form.SecondsInput.Text = "21.6"
+            Assert.Equal("23.3226666667", form.DecimalDegreesOutput.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutCloseButtonClosesTheForm()
+        Dim closed As Boolean = False
+        Using form As New QUAVITRO.AboutForm()
+            AddHandler form.FormClosed, Sub() closed = True
+            form.Show()
+            form.CloseFormButton.PerformClick()
+            Assert.True(closed)
+        End Using
+    End Sub
+End Class
