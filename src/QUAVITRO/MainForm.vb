@@ -195,7 +195,7 @@ Public Class MainForm
         If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Try
-                TextLog.SaveFile(SaveFileDialog.FileName, RichTextBoxStreamType.PlainText)
+                File.WriteAllText(SaveFileDialog.FileName, TextLog.Text, Encoding.UTF8)
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
