@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.IO
 Imports System.Reflection
 Imports QUAVITRO.EarthModel
 Imports QUAVITRO.Point
