@@ -1,8 +1,10 @@
 Public Class DialogTests
     Inherits DataFolder
 
-    <Fact>
-    Public Sub AddEllipsoidMarksAnEmptyFieldAndAddsNothing()
+    <Theory>
+    <InlineData("  ")>
+    <InlineData("6356911.946 m")>
+    Public Sub AddEllipsoidMarksAnEmptyOrNonNumericFieldAndAddsNothing(minorAxis As String)
         My.MyProject.Forms.MainForm = Nothing
         Dim main = My.MyProject.Forms.MainForm
         main.Show()
@@ -10,13 +12,30 @@ Public Class DialogTests
             form.Show()
             form.EllipsoidNameInput.Text = "Хейфорд 1909"
             form.SemiMajorAxisInput.Text = "6378388"
-            form.SemiMinorAxisInput.Text = "  "
+            form.SemiMinorAxisInput.Text = minorAxis
             form.ApplyChangesButton.PerformClick()
 
             Assert.Equal(Color.Aqua, form.SemiMinorAxisInput.BackColor)
             Assert.NotEqual(Color.Aqua, form.SemiMajorAxisInput.BackColor)
             Assert.Equal(3, main.earthModel.ellipsoid.Count)
             Assert.Equal(3, main.EllipsoidsList.Items.Count)
+            Assert.False(main.SaveEllipsoidsDataButton.Font.Bold)
+        End Using
+        My.MyProject.Forms.MainForm = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub EditEllipsoidMarksANonNumericFieldAndChangesNothing()
+        My.MyProject.Forms.MainForm = Nothing
+        Dim main = My.MyProject.Forms.MainForm
+        main.Show()
+        Using form As New QUAVITRO.EditExistingEllipsoidForm()
+            form.Show()
+            form.SemiMajorAxisInput.Text = "6378137 m"
+            form.ApplyChangesButton.PerformClick()
+
+            Assert.Equal(Color.Aqua, form.SemiMajorAxisInput.BackColor)
+            Assert.Equal(6378137, main.earthModel.ellipsoid(0).SemiMajorAxis)
             Assert.False(main.SaveEllipsoidsDataButton.Font.Bold)
         End Using
         My.MyProject.Forms.MainForm = Nothing

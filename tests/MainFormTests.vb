@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.IO
 Imports System.Reflection
 Imports QUAVITRO.EarthModel
 Imports QUAVITRO.Point
@@ -27,7 +28,7 @@ Public Class MainFormTests
     ''' </summary>
     <Theory>
     <InlineData(0, "3", "Sofia 4728506.292 8444274.100 -0.4610731710 1.0000381891 8 24", "Varna 4785332.115 9573148.593 0.6161196128 1.0000657941 9 27")>
-    <InlineData(1, "6", "Sofia 4728506.292 4444274.100 -0.4610731710 1.0000381891 4 24", "Varna 4787080.522 5329317.938 -1.4378947293 1.0003582370 5 30")>
+    <InlineData(1, "6", "Sofia 4730892.757 4690127.565 1.5735024858 1.0004445725 4 21", "Varna 4785332.115 5573148.593 0.6161196128 1.0000657941 5 27")>
     Public Sub TransformWritesTheTableOfEachPoint(zoneTypeIndex As Integer, degree As String, sofia As String, varna As String)
         Dim form As New QUAVITRO.MainForm()
         Using form
@@ -44,6 +45,11 @@ Public Class MainFormTests
             AssertRow(sofia, lines(2))
             AssertRow(varna, lines(3))
             Assert.True(form.SaveButton.Enabled)
+
+            points.Clear()
+            points.Add(New GeographicPoint("Bristol", 51.45, -2.59, 0))
+            form.TransformButton.PerformClick()
+            Assert.EndsWith(" -3", form.TextLog.Lines(3).TrimEnd())
         End Using
     End Sub
 
@@ -66,7 +72,10 @@ Public Class MainFormTests
             form.earthModel.ellipsoid.RemoveAt(1)
             form.earthModel.ellipsoid.Add(New Ellipsoid("Сфера", 6378000, 6378000))
             form.SaveEllipsoidsDataButton.Font = New Font(form.SaveEllipsoidsDataButton.Font, FontStyle.Bold)
+            ' A file dialog may have moved the current directory, as OpenFileDialog does on Windows.
+            Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Folder, "points")).FullName)
             form.SaveEllipsoidsDataButton.PerformClick()
+            Directory.SetCurrentDirectory(Folder)
             Assert.False(form.SaveEllipsoidsDataButton.Font.Bold)
         End Using
 
@@ -76,6 +85,17 @@ Public Class MainFormTests
             Assert.Equal(6378000, sphere.SemiMinorAxis)
             Assert.Equal(0, sphere.FirstEccentricity)
             Assert.Equal(6378000, sphere.RadiusOfCurvature)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OlderMainFormSavesEllipsoidsInTheFolderItStartedIn()
+        Using form As New GaussKruger.FormMain()
+            form.Show()
+            File.Delete("Ellipsoids.xml")
+            Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Folder, "points")).FullName)
+            form.btnApplyChanges.PerformClick()
+            Assert.True(File.Exists(Path.Combine(Folder, "Ellipsoids.xml")))
         End Using
     End Sub
 

@@ -66,10 +66,12 @@ Public Class FormAddNewEllipsoid
             If Not rejected Then
                 Select Case FormMain.flag
                     Case FormMain.Action.Add
+                        ' Built before the resize, so an axis that is not a number leaves the
+                        ' array as it was.
+                        Dim newEllipsoid As New ReferenceSystem.Ellipsoid(txtName.Text, Double.Parse(txtSemiMajorAxis.Text), Double.Parse(txtSemiMinorAxis.Text))
                         'resize the collection
                         ReDim Preserve ReferenceSystem.EllipsoidsGroup.Ellipsoids(UBound(ReferenceSystem.EllipsoidsGroup.Ellipsoids) + 1)
-                        ReferenceSystem.EllipsoidsGroup.Ellipsoids(UBound(ReferenceSystem.EllipsoidsGroup.Ellipsoids)) = _
-                            New ReferenceSystem.Ellipsoid(txtName.Text, Double.Parse(txtSemiMajorAxis.Text), Double.Parse(txtSemiMinorAxis.Text))
+                        ReferenceSystem.EllipsoidsGroup.Ellipsoids(UBound(ReferenceSystem.EllipsoidsGroup.Ellipsoids)) = newEllipsoid
 
                         ' Perform Add on the form
                         With FormMain.cboEllipsoid
@@ -77,12 +79,10 @@ Public Class FormAddNewEllipsoid
                         End With
                         MsgBox(String.Format("Елипсоидът {0} беше добавен успешно", txtName.Text), MsgBoxStyle.Information)
                     Case FormMain.Action.Change
-                        ' Perform Change on memory collection
-                        With ReferenceSystem.EllipsoidsGroup.Ellipsoids(FormMain.cboEllipsoid.SelectedIndex)
-                            .Name = txtName.Text
-                            .SemiMajorAxis = Double.Parse(txtSemiMajorAxis.Text)
-                            .SemiMinorAxis = Double.Parse(txtSemiMinorAxis.Text)
-                        End With
+                        ' Perform Change on memory collection with a new entry, so that nothing changes
+                        ' unless both axes are numbers and the derived values follow the new axes.
+                        ReferenceSystem.EllipsoidsGroup.Ellipsoids(FormMain.cboEllipsoid.SelectedIndex) = _
+                            New ReferenceSystem.Ellipsoid(txtName.Text, Double.Parse(txtSemiMajorAxis.Text), Double.Parse(txtSemiMinorAxis.Text))
 
                         ' Perform change on the form
                         FormMain.cboEllipsoid.Items(FormMain.cboEllipsoid.SelectedIndex) = txtName.Text

@@ -8,8 +8,8 @@ Public Class FormMain
     Dim default_directory As String = System.IO.Directory.GetCurrentDirectory()
     Dim point() As ReferenceSystem.GeographicPoint = {} 'масив, в който се записват всички координати
     ''' <summary>
-    ''' Both file names are relative, so loading and saving use whatever the current directory is at
-    ''' that moment.
+    ''' Both file names are relative to the folder the program starts in. Saving joins xmlFile to
+    ''' default_directory, since the file dialogs may change the current directory.
     ''' </summary>
     Dim xmlFile As String = "Ellipsoids.xml"
     Dim xsdFile As String = "EllipsoidSchema.xsd"
@@ -191,6 +191,8 @@ Public Class FormMain
 
     Private Sub ellipsoidChange() Handles cboEllipsoid.SelectedIndexChanged
         Try
+            ' Removing the selected item raises this with no selection (-1) before a new one is set.
+            If cboEllipsoid.SelectedIndex < 0 Then Return
             txtEquatorialRadius.Text = FormatNumber(ReferenceSystem.EllipsoidsGroup.Ellipsoids(cboEllipsoid.SelectedIndex).SemiMajorAxis, 3, TriState.True, TriState.False, TriState.False)
             txtPolarRadius.Text = FormatNumber(ReferenceSystem.EllipsoidsGroup.Ellipsoids(cboEllipsoid.SelectedIndex).SemiMinorAxis, 3, TriState.True, TriState.False, TriState.False)
         Catch ex As Exception
@@ -291,7 +293,7 @@ Public Class FormMain
     Private Sub ellipsoidsToXML() Handles btnApplyChanges.Click
         Try
             'сериализация на масив към XML файл
-            Dim Writer As New StreamWriter(xmlFile)
+            Dim Writer As New StreamWriter(Path.Combine(default_directory, xmlFile))
             Dim Serializer As New XmlSerializer(ReferenceSystem.EllipsoidsGroup.GetType())
             Dim ns As New XmlSerializerNamespaces()
             ' An empty prefix and namespace stop the serializer adding xsi and xsd declarations to

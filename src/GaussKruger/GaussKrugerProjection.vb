@@ -36,8 +36,9 @@ Public Module GaussKrugerProjection
             ' axis.
             Dim v As Double = Ellipsoid.SemiMajorAxis / Sqrt(1 - Ellipsoid.FirstEccentricity ^ 2 * (Sin(toRad(Latitude))) ^ 2)
             Dim t As Double = Tan(toRad(Latitude))
-            ' Holds the square root of e² cos² B, so the terms below square it.
-            Dim n_2 As Double = Sqrt(Ellipsoid.FirstEccentricity ^ 2 * (Cos(toRad(Latitude))) ^ 2)
+            ' Holds the square root of e′² cos² B, with e′² = e² / (1 − e²), so the terms below
+            ' square it.
+            Dim n_2 As Double = Sqrt(Ellipsoid.FirstEccentricity ^ 2 / (1 - Ellipsoid.FirstEccentricity ^ 2) * (Cos(toRad(Latitude))) ^ 2)
 
             Select Case type
                 Case 3
@@ -52,11 +53,12 @@ Public Module GaussKrugerProjection
                         End If
                     Next
                 Case 6
-                    ' Same search with 6° zones whose central meridians are multiples of 6. For
-                    ' example, 25° stops at 27, giving zone 4 and meridian 24°.
-                    For LongitudeOfOrigin = -3 To 363 Step 6
+                    ' Same search with 6° zones whose edges are multiples of 6, so zone n has its
+                    ' central meridian at 6n − 3. For example, 25° stops at 30, giving zone 5 and
+                    ' meridian 27°.
+                    For LongitudeOfOrigin = -6 To 360 Step 6
                         If LongitudeOfOrigin >= Longitude Then
-                            zone = Abs((LongitudeOfOrigin - 3) / 6)
+                            zone = Abs(LongitudeOfOrigin / 6)
                             LongitudeOfOrigin = LongitudeOfOrigin - 3
                             Exit For
                         End If

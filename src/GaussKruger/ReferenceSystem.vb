@@ -48,7 +48,8 @@ Public Module ReferenceSystem
             first_eccentricity = Math.Sqrt(1 - semi_minor_axis ^ 2 / semi_major_axis ^ 2)
             ' Same quantity as first_eccentricity squared; a=5, b=4 gives 9/25 = 0.36.
             first_eccentricity_squared = (semi_major_axis ^ 2 - semi_minor_axis ^ 2) / semi_major_axis ^ 2
-            second_eccentricity_squared = Math.Sqrt(semi_major_axis ^ 2 - semi_minor_axis ^ 2) / semi_minor_axis
+            ' a=5, b=4 gives 9/16 = 0.5625.
+            second_eccentricity_squared = (semi_major_axis ^ 2 - semi_minor_axis ^ 2) / semi_minor_axis ^ 2
         End Sub
 
 

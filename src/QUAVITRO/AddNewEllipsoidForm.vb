@@ -15,6 +15,7 @@ Public Class AddNewEllipsoidForm
     Private Sub ApplyChanges() Handles ApplyChangesButton.Click
 
         Dim AnyEmptyFields As Boolean = False
+        Dim AxisValue As Double
 
         ' цикъл, проверяващ всички полета за въведени данни
         ' по-конкретно, полетата попадащи в категорията "TextBox"
@@ -26,7 +27,8 @@ Public Class AddNewEllipsoidForm
                 If Field.GetType() Is GetType(TextBox) Then
 
                     ' проверка дали съдържанието на полето не е само с празни символи
-                    If Not String.IsNullOrWhiteSpace(Field.Text) Then
+                    ' An axis field must also hold a number that Double.Parse below accepts.
+                    If Not String.IsNullOrWhiteSpace(Field.Text) AndAlso (Field Is Me.EllipsoidNameInput OrElse Double.TryParse(Field.Text, AxisValue)) Then
                         ' Resetting to the default colour clears the mark left by an earlier
                         ' failed attempt.
                         Field.BackColor = System.Drawing.Color.Empty
@@ -43,8 +45,8 @@ Public Class AddNewEllipsoidForm
             ' заделяне на променливи, в които ще се съхраняват данните
             ' и присвояване на стойности
             Dim EllipsoidName As String = Me.EllipsoidNameInput.Text
-            ' Only blank fields are caught above, so text that is not a number makes Double.Parse
-            ' throw here. The decimal separator follows the current culture.
+            ' The check above let only numbers through in the axis fields. The decimal separator
+            ' follows the current culture.
             Dim SemiMajorAxis As Double = Double.Parse(Me.SemiMajorAxisInput.Text)
             Dim SemiMinorAxis As Double = Double.Parse(Me.SemiMinorAxisInput.Text)
 

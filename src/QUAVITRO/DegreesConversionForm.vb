@@ -6,9 +6,10 @@ Public Class DegreesConversionForm
     ''' Convert DD (decimal degrees) to DMS (degrees, minutes, seconds) values
     ''' </summary>
     Private Sub ConvertToDecimalDegrees() Handles DecimalDegreesInput.TextChanged
-        ' Text that is not numeric, such as an empty box, leaves the previous outputs in place.
-        If IsNumeric(DecimalDegreesInput.Text) Then
-            Dim m_DecimalDegrees As Decimal = Decimal.Parse(DecimalDegreesInput.Text)
+        ' Text that is not a decimal number, such as an empty box, leaves the previous outputs
+        ' in place.
+        Dim m_DecimalDegrees As Decimal
+        If Decimal.TryParse(DecimalDegreesInput.Text, m_DecimalDegrees) Then
             Dim m_DegreesSeparate As Decimal = m_DecimalDegrees
             ' Truncate rounds toward zero, so a negative angle also gives negative minutes and
             ' seconds: -12.5125 gives -12, -30, -45.
@@ -24,10 +25,8 @@ Public Class DegreesConversionForm
     ''' Convert DMS (degrees, minutes, seconds) to DD (decimal degrees) value
     ''' </summary>
     Private Sub ConvertToDegreesMinutesSeconds() Handles SecondsInput.TextChanged, MinutesInput.TextChanged, DegreesInput.TextChanged
-        If IsNumeric(DegreesInput.Text) And IsNumeric(MinutesInput.Text) And IsNumeric(SecondsInput.Text) Then
-            Dim m_InputDegrees As Decimal = Decimal.Parse(DegreesInput.Text)
-            Dim m_InputMinutes As Decimal = Decimal.Parse(MinutesInput.Text)
-            Dim m_InputSeconds As Decimal = Decimal.Parse(SecondsInput.Text)
+        Dim m_InputDegrees, m_InputMinutes, m_InputSeconds As Decimal
+        If Decimal.TryParse(DegreesInput.Text, m_InputDegrees) And Decimal.TryParse(MinutesInput.Text, m_InputMinutes) And Decimal.TryParse(SecondsInput.Text, m_InputSeconds) Then
             ' Each part is added with its own sign: 12, 30, 45 gives 12.5125, but -12, 30, 0 gives
             ' -11.5.
             Dim m_ConvertedDecimalDegrees As Decimal = m_InputDegrees + (m_InputMinutes / 60) + (m_InputSeconds / 3600)

@@ -18,12 +18,14 @@ Public Class EditExistingEllipsoidForm
 
     Private Sub ApplyChanges() Handles ApplyChangesButton.Click
         Dim inputHasErrors As Boolean = False
+        Dim axisValue As Double
         ' Only controls one level below the form's direct children are scanned, which reaches the
         ' three text boxes inside the group boxes.
         For Each top_ctrl As Control In Me.Controls
             For Each bottom_ctrl As Control In top_ctrl.Controls
                 If bottom_ctrl.GetType() Is GetType(TextBox) Then
-                    If Not String.IsNullOrWhiteSpace(bottom_ctrl.Text) Then
+                    ' An axis box must also hold a number that Double.Parse below accepts.
+                    If Not String.IsNullOrWhiteSpace(bottom_ctrl.Text) AndAlso (bottom_ctrl Is EllipsoidNameInput OrElse Double.TryParse(bottom_ctrl.Text, axisValue)) Then
                         bottom_ctrl.BackColor = Color.Empty
                     Else
                         inputHasErrors = True

@@ -173,7 +173,7 @@ Public Class MainForm
                                                                                            FormatNumber(meridianConvergence, 10, TriState.True, TriState.False, TriState.False),
                                                                                            FormatNumber(unitVectorOrtoH, 10, TriState.True, TriState.False, TriState.False),
                                                                                            unitVectorOrtoV.ToString(),
-                                                                                           Convert.ToUInt32(mapScale))
+                                                                                           Convert.ToInt32(mapScale))
 
                 outText.AppendLine()
             Next
@@ -274,9 +274,9 @@ Public Class MainForm
     Private Sub SaveEllipsoidsData() Handles SaveEllipsoidsDataButton.Click
 
         Try
-            ' This overwrites Ellipsoids.xml. The relative path resolves against the current
-            ' working directory when the save runs.
-            Dim writer As New StreamWriter(ellipsoidsFileLocation)
+            ' This overwrites Ellipsoids.xml in the folder the program started in, which the file
+            ' dialogs may have changed the current directory away from.
+            Dim writer As New StreamWriter(Path.Combine(defaultDirectory, ellipsoidsFileLocation))
             Dim serializer As New XmlSerializer(earthModel.GetType)
             Dim ns As New XmlSerializerNamespaces()
             ' The empty mapping stops the serializer from writing its default xsi/xsd declarations

@@ -146,8 +146,8 @@ Namespace QUAVITRO.EarthModel
             ' (a² − b²)/a², about 0.00669438, equal to FirstEccentricity squared. Transform
             ' squares FirstEccentricity instead of reading this.
             Me.ellipsoidFirstEccentricitySquared = ((Me.ellipsoidSemiMajorAxis ^ 2) - (Me.ellipsoidSemiMinorAxis ^ 2)) / (Me.ellipsoidSemiMajorAxis ^ 2)
-            ' Holds sqrt(a² − b²)/b, about 0.0820944 for the same axes.
-            Me.ellipsoidSecondEccentricitySquared = Sqrt((Me.ellipsoidSemiMajorAxis ^ 2) - (Me.ellipsoidSemiMinorAxis ^ 2)) / Me.ellipsoidSemiMinorAxis
+            ' (a² − b²)/b², about 0.00673950 for the same axes.
+            Me.ellipsoidSecondEccentricitySquared = ((Me.ellipsoidSemiMajorAxis ^ 2) - (Me.ellipsoidSemiMinorAxis ^ 2)) / (Me.ellipsoidSemiMinorAxis ^ 2)
         End Sub
 
     End Class

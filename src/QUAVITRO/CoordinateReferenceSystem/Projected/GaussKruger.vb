@@ -16,7 +16,7 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
         ''' <remarks></remarks>
         Private Structure Iteration
             ''' <summary>
-            ''' tgB holds the tangent of the latitude, and k holds the first eccentricity times the
+            ''' tgB holds the tangent of the latitude, and k holds the second eccentricity times the
             ''' cosine of the latitude. Both are set once per Transform call and reused by every
             ''' series below.
             ''' </summary>
@@ -72,7 +72,8 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
             ' method.
             radiusOfCurvatureInPrimeVertical = referenceEllipsoid.SemiMajorAxis / (Math.Sqrt(1 - ((Math.Pow(referenceEllipsoid.FirstEccentricity, 2) * (Math.Sin(DegToRad(latitude))) ^ 2))))
             iterationValues.tgB = Tan(DegToRad(latitude))
-            iterationValues.k = Sqrt(Pow(referenceEllipsoid.FirstEccentricity, 2) * (Cos(DegToRad(latitude)) ^ 2))
+            ' e′² = e² / (1 − e²), taken from FirstEccentricity like every other term here.
+            iterationValues.k = Sqrt(Pow(referenceEllipsoid.FirstEccentricity, 2) / (1 - Pow(referenceEllipsoid.FirstEccentricity, 2)) * (Cos(DegToRad(latitude)) ^ 2))
 
             ' An invalid zone type is shown in a message box and not rethrown. The method then
             ' carries on with the zone and longitudeOfOrigin values the caller passed in.
@@ -91,12 +92,12 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
                             End If
                         Next
                     Case 6
-                        ' Edges run −3, 3, 9 … 363. For 25.3° the edge is 27, giving zone 4 and
-                        ' origin 24. A longitude above the last edge leaves zone untouched and
-                        ' longitudeOfOrigin past the end of the range.
-                        For longitudeOfOrigin = -3 To 3 + (6 * 60) Step 6
+                        ' Edges run −6, 0, 6 … 360, so zone n has origin 6n − 3. For 25.3° the
+                        ' edge is 30, giving zone 5 and origin 27. A longitude above the last edge
+                        ' leaves zone untouched and longitudeOfOrigin past the end of the range.
+                        For longitudeOfOrigin = -6 To 6 * 60 Step 6
                             If Convert.ToDouble(longitudeOfOrigin) >= longitude Then
-                                zone = Convert.ToInt32(Abs(Decimal.Divide(longitudeOfOrigin - 3, 6)))
+                                zone = Convert.ToInt32(Abs(Decimal.Divide(longitudeOfOrigin, 6)))
                                 longitudeOfOrigin -= 3
                                 Exit For
                             End If
