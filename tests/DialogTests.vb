@@ -5,9 +5,7 @@ Public Class DialogTests
     <InlineData("  ")>
     <InlineData("6356911.946 m")>
     Public Sub AddEllipsoidMarksAnEmptyOrNonNumericFieldAndAddsNothing(minorAxis As String)
-        My.MyProject.Forms.MainForm = Nothing
-        Dim main = My.MyProject.Forms.MainForm
-        main.Show()
+        Dim main = ShownDefaultMainForm()
         Using form As New QUAVITRO.AddNewEllipsoidForm()
             form.Show()
             form.EllipsoidNameInput.Text = "Хейфорд 1909"
@@ -26,9 +24,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub EditEllipsoidMarksANonNumericFieldAndChangesNothing()
-        My.MyProject.Forms.MainForm = Nothing
-        Dim main = My.MyProject.Forms.MainForm
-        main.Show()
+        Dim main = ShownDefaultMainForm()
         Using form As New QUAVITRO.EditExistingEllipsoidForm()
             form.Show()
             form.SemiMajorAxisInput.Text = "6378137 m"
@@ -40,6 +36,16 @@ Public Class DialogTests
         End Using
         My.MyProject.Forms.MainForm = Nothing
     End Sub
+
+    ''' <summary>
+    ''' A fresh default main window, the one the ellipsoid dialogs reach through MainForm.
+    ''' </summary>
+    Private Shared Function ShownDefaultMainForm() As QUAVITRO.MainForm
+        My.MyProject.Forms.MainForm = Nothing
+        Dim main = My.MyProject.Forms.MainForm
+        main.Show()
+        Return main
+    End Function
 
     <Fact>
     Public Sub DegreesConverterConvertsBothWays()
