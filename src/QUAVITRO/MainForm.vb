@@ -136,21 +136,20 @@ Public Class MainForm
     End Sub
 
     Private Sub Transform() Handles TransformButton.Click
-        Dim X As Double
-        Dim Y As Double
+        Dim north As Double
+        Dim east As Double
         Dim meridianConvergence As Double
-        Dim mapScale As Decimal
-        Dim unitVectorOrtoH As Double
-        Dim unitVectorOrtoV As Integer
+        Dim longitudeOfOrigin As Decimal
+        Dim scale As Double
         Dim zone As Integer
+        Dim ellipsoidIndex As Integer
         Dim degree As Integer
 
         Dim outText As New StringBuilder()
 
         ' ZoneType only offers "3" and "6".
         degree = Int32.Parse(ZoneType.SelectedItem.ToString())
-        ' This is the index of the selected ellipsoid.
-        zone = EllipsoidsList.SelectedIndex
+        ellipsoidIndex = EllipsoidsList.SelectedIndex
 
         If (geographicPointList.Count > 0) Then
             outText.AppendFormat("ГАУСОВА ПРОЕКЦИЯ - {0} ГРАДУСОВИ ИВИЦИ", degree)
@@ -163,17 +162,17 @@ Public Class MainForm
 
             ' One projection object is built per run, from the zone width and ellipsoid chosen at
             ' click time.
-            Dim gaussKruger As New CoordinateReferenceSystem.Projected.GaussKruger(degree, earthModel.ellipsoid(zone))
+            Dim gaussKruger As New CoordinateReferenceSystem.Projected.GaussKruger(degree, earthModel.ellipsoid(ellipsoidIndex))
 
             For i As Integer = 0 To geographicPointList.Count - 1
-                gaussKruger.Transform(geographicPointList(i).Latitude, geographicPointList(i).Longitude, Y, X, meridianConvergence, unitVectorOrtoH, mapScale, unitVectorOrtoV)
+                gaussKruger.Transform(geographicPointList(i).Latitude, geographicPointList(i).Longitude, north, east, meridianConvergence, scale, longitudeOfOrigin, zone)
 
-                outText.AppendFormat("{0,-10} {1,-14} {2,-14} {3,-14} {4,-12} {5,-4} {6,-3}", geographicPointList(i).Name, FormatNumber(Y, 3, TriState.True, TriState.False, TriState.False),
-                                                                                           FormatNumber(X, 3, TriState.True, TriState.False, TriState.False),
+                outText.AppendFormat("{0,-10} {1,-14} {2,-14} {3,-14} {4,-12} {5,-4} {6,-3}", geographicPointList(i).Name, FormatNumber(north, 3, TriState.True, TriState.False, TriState.False),
+                                                                                           FormatNumber(east, 3, TriState.True, TriState.False, TriState.False),
                                                                                            FormatNumber(meridianConvergence, 10, TriState.True, TriState.False, TriState.False),
-                                                                                           FormatNumber(unitVectorOrtoH, 10, TriState.True, TriState.False, TriState.False),
-                                                                                           unitVectorOrtoV.ToString(),
-                                                                                           Convert.ToInt32(mapScale))
+                                                                                           FormatNumber(scale, 10, TriState.True, TriState.False, TriState.False),
+                                                                                           zone.ToString(),
+                                                                                           Convert.ToInt32(longitudeOfOrigin))
 
                 outText.AppendLine()
             Next
