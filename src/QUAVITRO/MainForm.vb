@@ -291,7 +291,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub ExitApplocation() Handles ItemExit.Click
+    Private Sub ExitApplication() Handles ItemExit.Click
         Application.Exit()
     End Sub
 
