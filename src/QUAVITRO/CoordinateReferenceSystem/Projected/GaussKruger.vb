@@ -16,12 +16,12 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
         ''' <remarks></remarks>
         Private Structure Iteration
             ''' <summary>
-            ''' tgB holds the tangent of the latitude, and k holds the second eccentricity times the
-            ''' cosine of the latitude. Both are set once per Transform call and reused by every
-            ''' series below.
+            ''' tgB holds the tangent of the latitude, and eta holds the second eccentricity times
+            ''' the cosine of the latitude. Both are set once per Transform call and reused by
+            ''' every series below.
             ''' </summary>
             Dim tgB As Double
-            Dim k As Double
+            Dim eta As Double
         End Structure
 
         ''' <summary>
@@ -73,7 +73,7 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
             radiusOfCurvatureInPrimeVertical = referenceEllipsoid.SemiMajorAxis / (Math.Sqrt(1 - ((Math.Pow(referenceEllipsoid.FirstEccentricity, 2) * (Math.Sin(DegToRad(latitude))) ^ 2))))
             iterationValues.tgB = Tan(DegToRad(latitude))
             ' e′² = e² / (1 − e²), taken from FirstEccentricity like every other term here.
-            iterationValues.k = Sqrt(Pow(referenceEllipsoid.FirstEccentricity, 2) / (1 - Pow(referenceEllipsoid.FirstEccentricity, 2)) * (Cos(DegToRad(latitude)) ^ 2))
+            iterationValues.eta = Sqrt(Pow(referenceEllipsoid.FirstEccentricity, 2) / (1 - Pow(referenceEllipsoid.FirstEccentricity, 2)) * (Cos(DegToRad(latitude)) ^ 2))
 
             ' An invalid zone type is shown in a message box and not rethrown. The method then
             ' carries on with the zone and longitudeOfOrigin values the caller passed in.
@@ -85,8 +85,8 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
                         ' zone 8 and origin 24. A longitude exactly on an edge stays in the lower
                         ' zone.
                         For longitudeOfOrigin = -1.5D To 1.5D + (3 * 120) Step 3
-                            If Convert.ToDouble(longitudeOfOrigin) >= longitude Then
-                                zone = CInt(Abs((Convert.ToDouble(longitudeOfOrigin) - 1.5) / 3))
+                            If longitudeOfOrigin >= longitude Then
+                                zone = CInt(Abs((longitudeOfOrigin - 1.5) / 3))
                                 longitudeOfOrigin -= 1.5D
                                 Exit For
                             End If
@@ -96,7 +96,7 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
                         ' edge is 30, giving zone 5 and origin 27. A longitude above the last edge
                         ' leaves zone untouched and longitudeOfOrigin past the end of the range.
                         For longitudeOfOrigin = -6 To 6 * 60 Step 6
-                            If Convert.ToDouble(longitudeOfOrigin) >= longitude Then
+                            If longitudeOfOrigin >= longitude Then
                                 zone = Convert.ToInt32(Abs(Decimal.Divide(longitudeOfOrigin, 6)))
                                 longitudeOfOrigin -= 3
                                 Exit For
@@ -111,7 +111,7 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
 
             ' Offset from the central meridian in radians. 25.3° against origin 24 gives 1.3°,
             ' about 0.02269.
-            deltaLongitude = DegToRad(longitude - Convert.ToDouble(longitudeOfOrigin))
+            deltaLongitude = DegToRad(longitude - longitudeOfOrigin)
 
             ' Meridian arc from the equator, a series in e² through the fourth power of e² with
             ' sine terms up to 8B. It is zero at latitude zero and negative south of the equator.
@@ -145,13 +145,13 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
             ' Изчисляване на северна координата
             north = meridianArcLength +
             0.5 * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 2) * iterationValues.tgB * Pow(deltaLongitude, 2) +
-            (1 / 24) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 4) * iterationValues.tgB * Pow(deltaLongitude, 4) * (5 - Pow((iterationValues.tgB), 2) + 9 * Pow(iterationValues.k, 2) + 4 * Pow(iterationValues.k, 4)) +
+            (1 / 24) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 4) * iterationValues.tgB * Pow(deltaLongitude, 4) * (5 - Pow((iterationValues.tgB), 2) + 9 * Pow(iterationValues.eta, 2) + 4 * Pow(iterationValues.eta, 4)) +
             (1 / 720) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 6) * iterationValues.tgB * Pow(deltaLongitude, 6) * (61 - 58 * Pow((iterationValues.tgB), 2) + Pow((iterationValues.tgB), 4))
 
             ' Изчисляване на източна координата
             east = radiusOfCurvatureInPrimeVertical * Cos(DegToRad(latitude)) * deltaLongitude +
-            (1 / 6) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 3) * Pow(deltaLongitude, 3) * (1 - Pow((iterationValues.tgB), 2) + Pow(iterationValues.k, 2)) +
-            (1 / 120) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 5) * Pow(deltaLongitude, 5) * (5 - 18 * Pow((iterationValues.tgB), 2) + Pow((iterationValues.tgB), 4) + 14 * Pow(iterationValues.k, 2) - 58 * Pow((iterationValues.tgB), 2) * Pow(iterationValues.k, 2))
+            (1 / 6) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 3) * Pow(deltaLongitude, 3) * (1 - Pow((iterationValues.tgB), 2) + Pow(iterationValues.eta, 2)) +
+            (1 / 120) * radiusOfCurvatureInPrimeVertical * Pow(Cos(DegToRad(latitude)), 5) * Pow(deltaLongitude, 5) * (5 - 18 * Pow((iterationValues.tgB), 2) + Pow((iterationValues.tgB), 4) + 14 * Pow(iterationValues.eta, 2) - 58 * Pow((iterationValues.tgB), 2) * Pow(iterationValues.eta, 2))
 
             ' Добавяне на номера на лентата и изчисляване на източната координата
             increaseToEast = 500000
@@ -161,13 +161,13 @@ Namespace QUAVITRO.CoordinateReferenceSystem.Projected
 
             ' Сближение на меридианите
             meridianConvergence = RadToDeg(Cos(DegToRad(latitude)) * iterationValues.tgB * deltaLongitude +
-            (1 / 3) * (Cos(DegToRad(latitude)) ^ 3) * iterationValues.tgB * Pow(deltaLongitude, 3) * (1 + 3 * Pow(iterationValues.k, 2) + 2 * Pow(iterationValues.k, 4)) +
+            (1 / 3) * (Cos(DegToRad(latitude)) ^ 3) * iterationValues.tgB * Pow(deltaLongitude, 3) * (1 + 3 * Pow(iterationValues.eta, 2) + 2 * Pow(iterationValues.eta, 4)) +
             (1 / 15) * (Cos(DegToRad(latitude)) ^ 5) * iterationValues.tgB * Pow(deltaLongitude, 5) * (2 - Pow(iterationValues.tgB, 2)))
 
             ' Относителна редукция на дължината (скалиране)
             scale = 1 +
-            0.5 * Pow(Cos(DegToRad(latitude)), 2) * (1 + Pow(iterationValues.k, 2)) * Pow(deltaLongitude, 2) +
-            (1 / 24) * Pow(Cos(DegToRad(latitude)), 4) * (5 - 4 * Pow(iterationValues.tgB, 2) + 14 * Pow(iterationValues.k, 2) - 28 * Pow(iterationValues.tgB, 2) * Pow(iterationValues.k, 2)) * Pow(deltaLongitude, 4) +
+            0.5 * Pow(Cos(DegToRad(latitude)), 2) * (1 + Pow(iterationValues.eta, 2)) * Pow(deltaLongitude, 2) +
+            (1 / 24) * Pow(Cos(DegToRad(latitude)), 4) * (5 - 4 * Pow(iterationValues.tgB, 2) + 14 * Pow(iterationValues.eta, 2) - 28 * Pow(iterationValues.tgB, 2) * Pow(iterationValues.eta, 2)) * Pow(deltaLongitude, 4) +
             (1 / 720) * Pow(Cos(DegToRad(latitude)), 6) * (61 - 148 * Pow(iterationValues.tgB, 2) + 16 * (Pow(iterationValues.tgB, 4))) * Pow(deltaLongitude, 6)
         End Sub
 
