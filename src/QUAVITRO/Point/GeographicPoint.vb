@@ -40,7 +40,7 @@ Namespace QUAVITRO.Point
         ''' <remarks></remarks>
         Private ReadOnly pointLongitude As Double
         ''' <summary>
-        ''' A longitude above 361.5 in 3° zones, or 363 in 6° zones, finds no zone in Transform.
+        ''' A longitude above 361.5 in 3° zones, or 360 in 6° zones, finds no zone in Transform.
         ''' </summary>
         ReadOnly Property Longitude As Double
             Get
