@@ -19,8 +19,8 @@ Public Class AddNewEllipsoidForm
 
         ' цикъл, проверяващ всички полета за въведени данни
         ' по-конкретно, полетата попадащи в категорията "TextBox"
-        For Each PictureBoxField As Control In Me.Controls
-            For Each Field As Control In PictureBoxField.Controls
+        For Each ParentControl As Control In Me.Controls
+            For Each Field As Control In ParentControl.Controls
                 ' The check goes only one level deep, into the children of the form's own
                 ' controls, so a text box needs to sit inside a container such as the group boxes
                 ' to be checked. Only exact TextBox types match.
