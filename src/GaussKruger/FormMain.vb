@@ -67,8 +67,8 @@ Public Class FormMain
             Dim Reader As New StreamReader(xmlFile)
             ' The serializer type comes from the existing instance, so EllipsoidsGroup must not be
             ' Nothing before this call.
-            Dim Serializer1 As New XmlSerializer(ReferenceSystem.EllipsoidsGroup.GetType())
-            ReferenceSystem.EllipsoidsGroup = CType(Serializer1.Deserialize(Reader), ReferenceSystem.Group)
+            Dim Serializer As New XmlSerializer(ReferenceSystem.EllipsoidsGroup.GetType())
+            ReferenceSystem.EllipsoidsGroup = CType(Serializer.Deserialize(Reader), ReferenceSystem.Group)
             Reader.Close()
 
             ' изпълване на списъка с елипсоиди
@@ -85,7 +85,7 @@ Public Class FormMain
             txtEquatorialRadius.Text = FormatNumber(ReferenceSystem.EllipsoidsGroup.Ellipsoids(0).SemiMajorAxis, 3, TriState.True, TriState.False, TriState.False)
             txtPolarRadius.Text = FormatNumber(ReferenceSystem.EllipsoidsGroup.Ellipsoids(0).SemiMinorAxis, 3, TriState.True, TriState.False, TriState.False)
             ' The point array is empty at load, so the button starts disabled.
-            btnTransformation.Enabled = If(point.Length > 0, True, False)
+            btnTransformation.Enabled = point.Length > 0
             btnSave.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -134,8 +134,8 @@ Public Class FormMain
     ''' is pressed.
     ''' </summary>
     Private Sub transform() Handles btnTransformation.Click
-        Dim y, x, longitudeZeroGrade, longitude, latitude As Double
-        Dim gaussKugerZone As Integer
+        Dim y, x, longitudeZeroGrade, scale, meridianConvergence As Double
+        Dim gaussKrugerZone As Integer
 
         Try
             If point.Length > 0 Then
@@ -152,15 +152,14 @@ Public Class FormMain
 
                 For i As Integer = 0 To point.Length - 1
                     ' CInt gives 3 or 6 from the cboType items. The ByRef outputs are overwritten
-                    ' for each point. The values returned in latitude and longitude go under the
-                    ' convergence and scale headings.
-                    GaussKrugerProjection.transformToProjected(CInt(cboType.SelectedItem), point(i).Latitude, point(i).Longitude, ReferenceSystem.EllipsoidsGroup.Ellipsoids(cboEllipsoid.SelectedIndex), x, y, latitude, longitude, longitudeZeroGrade, gaussKugerZone)
+                    ' for each point.
+                    GaussKrugerProjection.transformToProjected(CInt(cboType.SelectedItem), point(i).Latitude, point(i).Longitude, ReferenceSystem.EllipsoidsGroup.Ellipsoids(cboEllipsoid.SelectedIndex), x, y, meridianConvergence, scale, longitudeZeroGrade, gaussKrugerZone)
 
                     'Извеждане на конвертираните координати
                     With txtResult
                         ' Pad widths 10/14/14/14/12/4 match the header, so columns line up in the
                         ' monospace font. A name longer than 10 characters shifts its row.
-                        .Text &= String.Format("{0} {1} {2} {3} {4} {5} {6}{7}", point(i).Name.PadRight(10), FormatNumber(x, 3, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(y, 3, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(latitude, 10, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(longitude, 10, TriState.True, TriState.False, TriState.False).PadRight(12), CStr(gaussKugerZone).PadRight(4), longitudeZeroGrade, Environment.NewLine)
+                        .Text &= String.Format("{0} {1} {2} {3} {4} {5} {6}{7}", point(i).Name.PadRight(10), FormatNumber(x, 3, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(y, 3, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(meridianConvergence, 10, TriState.True, TriState.False, TriState.False).PadRight(14), FormatNumber(scale, 10, TriState.True, TriState.False, TriState.False).PadRight(12), CStr(gaussKrugerZone).PadRight(4), longitudeZeroGrade, Environment.NewLine)
                     End With
                 Next
                 btnSave.Enabled = True
