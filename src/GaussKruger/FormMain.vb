@@ -244,9 +244,9 @@ Public Class FormMain
             ' Dispatches on the button caption, so renaming a caption leaves flag unchanged.
             Select Case CType(sender, ToolStripButton).Text
                 Case "Добавяне"
-                    flag = 1
+                    flag = Action.Add
                 Case "Редактиране"
-                    flag = 2
+                    flag = Action.Change
             End Select
             FormAddNewEllipsoid.ShowDialog()
         Catch ex As Exception
