@@ -36,9 +36,9 @@ Public Module GaussKrugerProjection
             ' axis.
             Dim v As Double = Ellipsoid.SemiMajorAxis / Sqrt(1 - Ellipsoid.FirstEccentricity ^ 2 * (Sin(toRad(Latitude))) ^ 2)
             Dim t As Double = Tan(toRad(Latitude))
-            ' Holds the square root of e′² cos² B, with e′² = e² / (1 − e²), so the terms below
+            ' η, the square root of e′² cos² B, with e′² = e² / (1 − e²), so the terms below
             ' square it.
-            Dim n_2 As Double = Sqrt(Ellipsoid.FirstEccentricity ^ 2 / (1 - Ellipsoid.FirstEccentricity ^ 2) * (Cos(toRad(Latitude))) ^ 2)
+            Dim eta As Double = Sqrt(Ellipsoid.FirstEccentricity ^ 2 / (1 - Ellipsoid.FirstEccentricity ^ 2) * (Cos(toRad(Latitude))) ^ 2)
 
             Select Case type
                 Case 3
@@ -81,24 +81,24 @@ Public Module GaussKrugerProjection
 
             ' No central scale factor is applied, so the central meridian keeps its true length.
             X = m + 1 / 2 * v * (Cos(toRad(Latitude))) ^ 2 * t * dL ^ 2 _
-                + 1 / 24 * v * (Cos(toRad(Latitude))) ^ 4 * t * dL ^ 4 * (5 - t ^ 2 + 9 * n_2 ^ 2 + 4 * n_2 ^ 4) _
+                + 1 / 24 * v * (Cos(toRad(Latitude))) ^ 4 * t * dL ^ 4 * (5 - t ^ 2 + 9 * eta ^ 2 + 4 * eta ^ 4) _
                 + 1 / 720 * v * (Cos(toRad(Latitude))) ^ 6 * t * dL ^ 6 * (61 - 58 * t ^ 2 + t ^ 4)
 
             ' The zone number fills the millions and 500000 offsets the central meridian, so zone
             ' 8 at dL = 0 gives 8500000.
             Y = zone * 1000000.0 + 500000 + (v * Cos(toRad(Latitude)) * dL _
-                + 1 / 6 * v * (Cos(toRad(Latitude))) ^ 3 * dL ^ 3 * (1 - t ^ 2 + n_2 ^ 2) _
-                + 1 / 120 * v * (Cos(toRad(Latitude))) ^ 5 * dL ^ 5 * (5 - 18 * t ^ 2 + t ^ 4 + 14 * n_2 ^ 2 - 58 * t ^ 2 * n_2 ^ 2))
+                + 1 / 6 * v * (Cos(toRad(Latitude))) ^ 3 * dL ^ 3 * (1 - t ^ 2 + eta ^ 2) _
+                + 1 / 120 * v * (Cos(toRad(Latitude))) ^ 5 * dL ^ 5 * (5 - 18 * t ^ 2 + t ^ 4 + 14 * eta ^ 2 - 58 * t ^ 2 * eta ^ 2))
 
             ' Converted to degrees. The sign follows dL and t, so it is negative west of the
             ' central meridian in the northern hemisphere.
             MeridianConvergence = toDeg(Cos(toRad(Latitude)) * t * dL _
-                + 1 / 3 * (Cos(toRad(Latitude))) ^ 3 * t * dL ^ 3 * (1 + 3 * n_2 ^ 2 + 2 * n_2 ^ 4) _
+                + 1 / 3 * (Cos(toRad(Latitude))) ^ 3 * t * dL ^ 3 * (1 + 3 * eta ^ 2 + 2 * eta ^ 4) _
                 + 1 / 15 * (Cos(toRad(Latitude))) ^ 5 * t * dL ^ 5 * (2 - t ^ 2))
 
             ' Equals 1 on the central meridian and grows with dL².
-            Scale = 1 + 1 / 2 * (Cos(toRad(Latitude))) ^ 2 * (1 + n_2 ^ 2) * dL ^ 2 _
-                + 1 / 24 * (Cos(toRad(Latitude))) ^ 4 * (5 - 4 * t ^ 2 + 14 * n_2 ^ 2 - 28 * t ^ 2 * n_2 ^ 2) * dL ^ 4 _
+            Scale = 1 + 1 / 2 * (Cos(toRad(Latitude))) ^ 2 * (1 + eta ^ 2) * dL ^ 2 _
+                + 1 / 24 * (Cos(toRad(Latitude))) ^ 4 * (5 - 4 * t ^ 2 + 14 * eta ^ 2 - 28 * t ^ 2 * eta ^ 2) * dL ^ 4 _
                 + 1 / 720 * (Cos(toRad(Latitude))) ^ 6 * (61 - 148 * t ^ 2 + 16 * t ^ 4) * dL ^ 6
         Catch ex As Exception
             ' The error only reaches the user, and the caller gets no signal that the outputs were
