@@ -108,9 +108,8 @@ Public Class MainForm
                         ' fields: name, latitude, longitude. Blank lines, tabs or doubled spaces
                         ' give another count and stop the read.
                         Dim data As String() = Split(fileOutput, " ")
-                        Dim fileOutputLength As Integer = data.Length
 
-                        Select Case fileOutputLength
+                        Select Case data.Length
                             Case 3
                                 ' Points are appended to the existing list, so a second file adds
                                 ' to the first. Lines read before a bad line stay in the list.
