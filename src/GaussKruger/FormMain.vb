@@ -256,14 +256,14 @@ Public Class FormMain
 
     Private Sub deleteEllipsoid() Handles btnDeleteEllipsoid.Click
         Try
-            Dim object_selector As DialogResult
-            object_selector = MessageBox.Show("Изтриване на елипсоид?", "Изтриване на елипсоид", MessageBoxButtons.YesNo)
-            If object_selector = Windows.Forms.DialogResult.Yes Then
+            Dim answer As DialogResult
+            answer = MessageBox.Show("Изтриване на елипсоид?", "Изтриване на елипсоид", MessageBoxButtons.YesNo)
+            If answer = Windows.Forms.DialogResult.Yes Then
                 ' At least one ellipsoid always remains, so index 0 stays valid.
                 If ReferenceSystem.EllipsoidsGroup.Ellipsoids.Length > 1 Then
-                    Dim item_selector As Integer = cboEllipsoid.SelectedIndex
+                    Dim selected_index As Integer = cboEllipsoid.SelectedIndex
                     'преместване на всички обекти от масива с една позиция в посока към началото на масива
-                    For index As Integer = item_selector To UBound(ReferenceSystem.EllipsoidsGroup.Ellipsoids) - 1
+                    For index As Integer = selected_index To UBound(ReferenceSystem.EllipsoidsGroup.Ellipsoids) - 1
                         ReferenceSystem.EllipsoidsGroup.Ellipsoids(index) = ReferenceSystem.EllipsoidsGroup.Ellipsoids(index + 1)
                     Next index
 
@@ -273,7 +273,7 @@ Public Class FormMain
                     With cboEllipsoid
                         ' Removing the same index keeps the list aligned with the array. Resetting
                         ' to 0 refreshes the radii.
-                        .Items.RemoveAt(item_selector)
+                        .Items.RemoveAt(selected_index)
                         .SelectedIndex = 0
                     End With
                 Else
