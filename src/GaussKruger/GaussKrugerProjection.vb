@@ -36,8 +36,8 @@ Public Module GaussKrugerProjection
             ' axis.
             Dim v As Double = Ellipsoid.SemiMajorAxis / Sqrt(1 - Ellipsoid.FirstEccentricity ^ 2 * (Sin(toRad(Latitude))) ^ 2)
             Dim t As Double = Tan(toRad(Latitude))
-            ' η, the square root of e′² cos² B, with e′² = e² / (1 − e²), so the terms below
-            ' square it.
+            ' η, the square root of e′² cos² B with e′² = e² / (1 − e²). The terms below use its
+            ' square and fourth power.
             Dim eta As Double = Sqrt(Ellipsoid.FirstEccentricity ^ 2 / (1 - Ellipsoid.FirstEccentricity ^ 2) * (Cos(toRad(Latitude))) ^ 2)
 
             Select Case type
